@@ -1,0 +1,2 @@
+<%@ Page Inherits="ASP.CompanyTermsDictionarygrid" %>
+<form runat="server"></form>

@@ -1,0 +1,2 @@
+CREATE TABLE CompanyTermsDictionary (ID INTEGER PRIMARY KEY, Term TEXT);
+CREATE TABLE FlightCompanyDictionary (ID INTEGER PRIMARY KEY, Name TEXT);

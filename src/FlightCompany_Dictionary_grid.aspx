@@ -1,0 +1,2 @@
+<%@ Page Inherits="FlightCompanyDictionarygrid" %>
+<form runat="server"></form>
